@@ -123,6 +123,7 @@ Public Class Main
                     End If
                     Dim newestversion As String
                     newestversion = sr.ReadToEnd()
+                    sr.Close()
                     Dim currentversion As String = My.Settings.BuildVersion
 
                     If String.Compare(newestversion, currentversion) = 0 Then
@@ -150,6 +151,7 @@ Public Class Main
                     End If
                     Dim newestversion As String
                     newestversion = sr.ReadToEnd()
+                    sr.Close()
                     Dim currentversion As String = My.Settings.BuildVersion
                     If String.Compare(newestversion, currentversion) = 0 Then
                         CheckNetplay()
@@ -324,7 +326,7 @@ Public Class Main
             zipLocal = "update.zip"
             Dim HttpWRes As HttpWebResponse
             Try
-                HttpWRes = CType(WebRequest.Create("https://u.miririx.co.uk/Updates/PKMNCC/pkmncc.zip"), HttpWebRequest).GetResponse()
+                HttpWRes = CType(WebRequest.Create(My.Settings.UpdateServer & "pkmncc.zip"), HttpWebRequest).GetResponse()
             Catch ex As Exception
                 MsgBox("Could not connect to the MiriRix Productions game services. Please check your Internet connection and/or proxy settings.", MsgBoxStyle.Critical, "Connection Error")
                 Label1.Visible = False
@@ -365,7 +367,7 @@ Public Class Main
                     Dim fileSize As String
                     fileSize = "" & Math.Round(iFileSize / 1024 / 1024, 2) & " MB"
                     Label1.Text = "Downloading update... " & iPercent & "% of " & fileSize
-                    Updater.ReportProgress(iPercent)
+                    BuildDownloader.ReportProgress(iPercent)
                     Label1.Refresh()
                     stopWatch0.Reset()
                     timeCount = 0

@@ -113,6 +113,12 @@ Public Class SettingsPanelGame
     End Sub
 
     Private Sub Settings_Closing(sender As Object, e As CancelEventArgs) Handles Me.Closing
+        If MuteCheckBox.Checked = True Then
+            My.Settings.MuteGameVolume = 1
+        Else
+            My.Settings.MuteGameVolume = 0
+            My.Settings.GameVolume = VolumeTrackBar.Value
+        End If
         ' This handler runs on every close, including after the Back button. The relative path
         ' resolves against the current working directory. The file is emptied first, so the
         ' append-mode writer below starts from nothing.
