@@ -66,7 +66,7 @@ Partial Class WhatsNew
             "- Netplay starts the netplay client, after the same update check." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "- The controller button starts AntiMicroX to map a controller to keys." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "- The Settings Panel sets the game's options, the launcher's behaviour and update checks." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "- The launcher can hide in the system tray while the game runs."
+            "- The launcher hides or closes while the game runs, and can minimise to the system tray."
         '
         'CloseButton
         '

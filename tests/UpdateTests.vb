@@ -17,6 +17,22 @@ Public Class UpdateTests
     End Sub
 
     <Fact>
+    Public Sub Play_NewVersionCancelledThreeTimes_AsksEachTimeAndStartsNothing()
+        Run(Sub()
+                Settings.BuildVersion = "1.0"
+                Dim launcher = OpenMain()
+                Using prompts As New Dialogs(other:=Sub(prompt) CType(prompt, UpdaterPromptGame).LaterButton.PerformClick())
+                    For Each attempt In {1, 2, 3}
+                        launcher.PlayButton.PerformClick()
+                        Assert.True(WaitFor(Function() prompts.Titles.Count = attempt))
+                    Next
+                    Assert.Equal({"Game Update", "Game Update", "Game Update"}, prompts.Titles)
+                End Using
+                Assert.Empty(Started())
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ForceGameReinstall_DownloadsAndPlays()
         Run(Sub()
                 Dim launcher = OpenMain()
