@@ -230,12 +230,12 @@ Public Class Main
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As DoWorkEventArgs) Handles Updater.DoWork
         'The code here is to download the launcher update.
         Try
-            TaskbarManager.Instance.SetProgressValue(ProgressBar1.Value, Me.Handle)
-            CloseButton.Enabled = False
-            PlayButton.Enabled = False
-            OnlineButton.Enabled = False
-            Label1.Visible = True
-            Label1.Text = "Waiting..."
+            Invoke(Sub() TaskbarManager.Instance.SetProgressValue(ProgressBar1.Value, ProgressBar1.Maximum, Me.Handle))
+            Invoke(Sub() CloseButton.Enabled = False)
+            Invoke(Sub() PlayButton.Enabled = False)
+            Invoke(Sub() OnlineButton.Enabled = False)
+            Invoke(Sub() Label1.Visible = True)
+            Invoke(Sub() Label1.Text = "Waiting...")
             Dim zipLocal As String
             zipLocal = "update.exe"
             Dim HttpWRes As HttpWebResponse
@@ -243,57 +243,67 @@ Public Class Main
                 HttpWRes = CType(WebRequest.Create(setup), HttpWebRequest).GetResponse()
             Catch ex As Exception
                 MsgBox("Could not connect to the MiriRix Productions game services. Please check your Internet connection and/or proxy settings.", MsgBoxStyle.Critical, "Connection Error")
+                e.Cancel = True
                 Return
             End Try
             Dim iFileSize As Long = HttpWRes.ContentLength
-            Dim fs As New FileStream(zipLocal, FileMode.Create)
+            Using fs As New FileStream(zipLocal, FileMode.Create)
 
-            Dim dataBuffer As Byte()
-            Dim bytesRead As Integer
-            Dim totalBytesRead As Long = 0
-            Dim stopWatch0 As New Stopwatch()
-            Dim timeCount As Integer = 0
-            Do
-                stopWatch0.Start()
+                Dim dataBuffer As Byte()
+                Dim bytesRead As Integer
+                Dim totalBytesRead As Long = 0
+                Dim stopWatch0 As New Stopwatch()
+                Dim timeCount As Integer = 0
+                Do
+                    stopWatch0.Start()
 
-                dataBuffer = New Byte(4095) {}
-                bytesRead = HttpWRes.GetResponseStream().Read(dataBuffer, 0, dataBuffer.Length)
+                    dataBuffer = New Byte(4095) {}
+                    bytesRead = HttpWRes.GetResponseStream().Read(dataBuffer, 0, dataBuffer.Length)
 
-                totalBytesRead += bytesRead
-                Dim iPercent As Long = CLng((totalBytesRead * 100) / iFileSize)
+                    totalBytesRead += bytesRead
+                    Dim iPercent As Long = CLng((totalBytesRead * 100) / iFileSize)
 
-                If bytesRead = 0 Then
-                    Exit Do
-                End If
+                    If bytesRead = 0 Then
+                        Exit Do
+                    End If
 
-                fs.Write(dataBuffer, 0, bytesRead)
-                stopWatch0.Stop()
-                timeCount += 1
+                    fs.Write(dataBuffer, 0, bytesRead)
+                    stopWatch0.Stop()
+                    timeCount += 1
 
-                If timeCount >= 5 Then
-                    Dim dlSpeed As String
-                    dlSpeed = "" & Math.Round(((20 * 1024) / (stopWatch0.ElapsedMilliseconds / 1000)) / 1024 / 1024, 2) & " MB/s"
-                    Dim fileSize As String
-                    fileSize = "" & Math.Round(iFileSize / 1024 / 1024, 2) & " MB"
-                    Label1.Text = "Downloading update... " & iPercent & "% of " & fileSize
-                    Updater.ReportProgress(iPercent)
-                    Label1.Refresh()
-                    stopWatch0.Reset()
-                    timeCount = 0
-                End If
-            Loop While True
-            HttpWRes.GetResponseStream().Close()
-            fs.Close()
-            Label1.Text = "Waiting for installer..."
-            Label1.Refresh()
+                    If timeCount >= 5 Then
+                        Dim dlSpeed As String
+                        dlSpeed = "" & Math.Round(((20 * 1024) / (stopWatch0.ElapsedMilliseconds / 1000)) / 1024 / 1024, 2) & " MB/s"
+                        Dim fileSize As String
+                        fileSize = "" & Math.Round(iFileSize / 1024 / 1024, 2) & " MB"
+                        Invoke(Sub() Label1.Text = "Downloading update... " & iPercent & "% of " & fileSize)
+                        Updater.ReportProgress(iPercent)
+                        Invoke(Sub() Label1.Refresh())
+                        stopWatch0.Reset()
+                        timeCount = 0
+                    End If
+                Loop While True
+                HttpWRes.GetResponseStream().Close()
+            End Using
+            Invoke(Sub() Label1.Text = "Waiting for installer...")
+            Invoke(Sub() Label1.Refresh())
         Catch
             MsgBox("Could not connect to the MiriRix Productions game services. Please check your Internet connection and/or proxy settings.", MsgBoxStyle.Critical, "Connection Error")
+            e.Cancel = True
             Return
         End Try
 
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles Updater.RunWorkerCompleted
+        If e.Cancelled Then
+            ' The download failed and DoWork said so: the launcher stays open, as before the update.
+            Label1.Visible = False
+            CloseButton.Enabled = True
+            PlayButton.Enabled = True
+            OnlineButton.Enabled = True
+            Return
+        End If
         CheckWriteVersion()
         Try
             Process.Start("update.exe")
@@ -301,7 +311,7 @@ Public Class Main
             MsgBox("Unable to start the update executable, make sure that the update downloaded properly or any anti-virus hasn't deleted the file.", MsgBoxStyle.Critical, "Update Process Error")
         End Try
         ProgressBar1.Value = 0
-        TaskbarManager.Instance.SetProgressValue(ProgressBar1.Value, Me.Handle)
+        TaskbarManager.Instance.SetProgressValue(ProgressBar1.Value, ProgressBar1.Maximum, Me.Handle)
         Label1.Visible = False
         Me.Close()
     End Sub
@@ -315,13 +325,13 @@ Public Class Main
     
 #Region "Build Downloader"
     Private Sub BuildDownloader_DoWork(sender As Object, e As DoWorkEventArgs) Handles BuildDownloader.DoWork
-        Label1.Visible = True
-        Label1.Text = "Waiting..."
+        Invoke(Sub() Label1.Visible = True)
+        Invoke(Sub() Label1.Text = "Waiting...")
         Try
-            TaskbarManager.Instance.SetProgressValue(ProgressBar1.Value, Me.Handle)
-            CloseButton.Enabled = False
-            PlayButton.Enabled = False
-            OnlineButton.Enabled = False
+            Invoke(Sub() TaskbarManager.Instance.SetProgressValue(ProgressBar1.Value, ProgressBar1.Maximum, Me.Handle))
+            Invoke(Sub() CloseButton.Enabled = False)
+            Invoke(Sub() PlayButton.Enabled = False)
+            Invoke(Sub() OnlineButton.Enabled = False)
             Dim zipLocal As String
             zipLocal = "update.zip"
             Dim HttpWRes As HttpWebResponse
@@ -329,54 +339,55 @@ Public Class Main
                 HttpWRes = CType(WebRequest.Create(My.Settings.UpdateServer & "pkmncc.zip"), HttpWebRequest).GetResponse()
             Catch ex As Exception
                 MsgBox("Could not connect to the MiriRix Productions game services. Please check your Internet connection and/or proxy settings.", MsgBoxStyle.Critical, "Connection Error")
-                Label1.Visible = False
-                CloseButton.Enabled = True
-                PlayButton.Enabled = True
-                OnlineButton.Enabled = True
+                Invoke(Sub() Label1.Visible = False)
+                Invoke(Sub() CloseButton.Enabled = True)
+                Invoke(Sub() PlayButton.Enabled = True)
+                Invoke(Sub() OnlineButton.Enabled = True)
+                e.Cancel = True
                 Return
             End Try
             Dim iFileSize As Long = HttpWRes.ContentLength
-            Dim fs As New FileStream(zipLocal, FileMode.Create)
+            Using fs As New FileStream(zipLocal, FileMode.Create)
 
-            Dim dataBuffer As Byte()
-            Dim bytesRead As Integer
-            Dim totalBytesRead As Long = 0
-            Dim stopWatch0 As New Stopwatch()
-            Dim timeCount As Integer = 0
-            Label1.Text = "Downloading game update..."
-            Do
-                stopWatch0.Start()
+                Dim dataBuffer As Byte()
+                Dim bytesRead As Integer
+                Dim totalBytesRead As Long = 0
+                Dim stopWatch0 As New Stopwatch()
+                Dim timeCount As Integer = 0
+                Invoke(Sub() Label1.Text = "Downloading game update...")
+                Do
+                    stopWatch0.Start()
 
-                dataBuffer = New Byte(4095) {}
-                bytesRead = HttpWRes.GetResponseStream().Read(dataBuffer, 0, dataBuffer.Length)
+                    dataBuffer = New Byte(4095) {}
+                    bytesRead = HttpWRes.GetResponseStream().Read(dataBuffer, 0, dataBuffer.Length)
 
-                totalBytesRead += bytesRead
-                Dim iPercent As Long = CLng((totalBytesRead * 100) / iFileSize)
+                    totalBytesRead += bytesRead
+                    Dim iPercent As Long = CLng((totalBytesRead * 100) / iFileSize)
 
-                If bytesRead = 0 Then
-                    Exit Do
-                End If
+                    If bytesRead = 0 Then
+                        Exit Do
+                    End If
 
-                fs.Write(dataBuffer, 0, bytesRead)
-                stopWatch0.Stop()
-                timeCount += 1
+                    fs.Write(dataBuffer, 0, bytesRead)
+                    stopWatch0.Stop()
+                    timeCount += 1
 
-                If timeCount >= 5 Then
-                    Dim dlSpeed As String
-                    dlSpeed = "" & Math.Round(((20 * 1024) / (stopWatch0.ElapsedMilliseconds / 1000)) / 1024 / 1024, 2) & " MB/s"
-                    Dim fileSize As String
-                    fileSize = "" & Math.Round(iFileSize / 1024 / 1024, 2) & " MB"
-                    Label1.Text = "Downloading update... " & iPercent & "% of " & fileSize
-                    BuildDownloader.ReportProgress(iPercent)
-                    Label1.Refresh()
-                    stopWatch0.Reset()
-                    timeCount = 0
-                End If
-            Loop While True
-            HttpWRes.GetResponseStream().Close()
-            fs.Close()
-            Label1.Text = "Installing game update..."
-            Label1.Refresh()
+                    If timeCount >= 5 Then
+                        Dim dlSpeed As String
+                        dlSpeed = "" & Math.Round(((20 * 1024) / (stopWatch0.ElapsedMilliseconds / 1000)) / 1024 / 1024, 2) & " MB/s"
+                        Dim fileSize As String
+                        fileSize = "" & Math.Round(iFileSize / 1024 / 1024, 2) & " MB"
+                        Invoke(Sub() Label1.Text = "Downloading update... " & iPercent & "% of " & fileSize)
+                        BuildDownloader.ReportProgress(iPercent)
+                        Invoke(Sub() Label1.Refresh())
+                        stopWatch0.Reset()
+                        timeCount = 0
+                    End If
+                Loop While True
+                HttpWRes.GetResponseStream().Close()
+            End Using
+            Invoke(Sub() Label1.Text = "Installing game update...")
+            Invoke(Sub() Label1.Refresh())
 
             'unzip
 
@@ -390,17 +401,18 @@ Public Class Main
             End Using
         Catch
             MsgBox("Connection to the MiriRix Productions Game Services was lost. Please check your Internet connection and/or proxy settings.", MsgBoxStyle.Critical, "Connection Error")
-            Label1.Visible = False
-            CloseButton.Enabled = True
-            PlayButton.Enabled = True
-            OnlineButton.Enabled = True
+            Invoke(Sub() Label1.Visible = False)
+            Invoke(Sub() CloseButton.Enabled = True)
+            Invoke(Sub() PlayButton.Enabled = True)
+            Invoke(Sub() OnlineButton.Enabled = True)
+            e.Cancel = True
         End Try
 
     End Sub
 
     Private Sub BuildDownloader_ProgressChanged(sender As Object, e As ProgressChangedEventArgs) Handles BuildDownloader.ProgressChanged
         ProgressBar1.Value = e.ProgressPercentage
-        TaskbarManager.Instance.SetProgressValue(ProgressBar1.Value, Me.Handle)
+        TaskbarManager.Instance.SetProgressValue(ProgressBar1.Value, ProgressBar1.Maximum, Me.Handle)
     End Sub
 
     Private Sub BuildDownloader_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BuildDownloader.RunWorkerCompleted
@@ -409,7 +421,8 @@ Public Class Main
         PlayButton.Enabled = True
         OnlineButton.Enabled = True
         ProgressBar1.Value = 0
-        TaskbarManager.Instance.SetProgressValue(ProgressBar1.Value, Me.Handle)
+        TaskbarManager.Instance.SetProgressValue(ProgressBar1.Value, ProgressBar1.Maximum, Me.Handle)
+        If e.Cancelled Then Return
         CheckWriteVersion()
         PlayPKMNCC()
     End Sub

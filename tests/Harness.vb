@@ -12,7 +12,7 @@ Friend Module Harness
     Private ReadOnly UserData As String = KeepSettingsAside()
     Private ReadOnly Jobs As New BlockingCollection(Of Action)
     Private ReadOnly UiThread As Thread = StartUiThread()
-    Private ReadOnly ServerFolder As String = Path.Combine(Path.GetTempPath(), "pkmncc-tests-server")
+    Friend ReadOnly ServerFolder As String = Path.Combine(Path.GetTempPath(), "pkmncc-tests-server")
     Friend ReadOnly ServerUrl As String = StartServer()
     ' An address on this machine where nothing listens.
     Friend Const DeadServer As String = "http://127.0.0.1:1/"
@@ -139,6 +139,12 @@ Friend Module Harness
         Application.DoEvents()
         Return launcher
     End Function
+
+    ' Types a file's path into an open or save dialog's name box and presses its Open or Save button.
+    Friend Sub ChooseFile(dialog As Form, fileName As String)
+        dialog.Controls.OfType(Of ComboBox).Single(Function(box) box.GetType() Is GetType(ComboBox) AndAlso box.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
+        dialog.AcceptButton.PerformClick()
+    End Sub
 
     Friend Sub ClickLink(link As LinkLabel)
         GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})

@@ -16,9 +16,5 @@ Namespace Microsoft.WindowsAPICodePack.Taskbar
             _currentValue = currentValue
             _maximumValue = maximumValue
         End Sub
-
-        Public Sub SetProgressValue(currentValue As Integer, windowHandle As IntPtr)
-            _currentValue = currentValue
-        End Sub
     End Class
 End Namespace
