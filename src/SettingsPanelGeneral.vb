@@ -80,6 +80,7 @@ Public Class SettingsPanelGeneral
         Else
             My.Settings.Minimising = 0
         End If
+        My.Settings.Save()
 
     End Sub
 
@@ -93,14 +94,14 @@ Public Class SettingsPanelGeneral
         SaveSettings.Filter = "INI (Win32 Settings) (*.ini)|*.ini"
         SaveSettings.CheckPathExists = True
         SaveSettings.Title = "Export PKMNCC Settings"
+        SaveSettings.RestoreDirectory = True
 
         If SaveSettings.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
 
             Try
 
+                TextBox1.Text = File.ReadAllText("game.ini")
                 Dim Writer As StreamWriter = File.CreateText(SaveSettings.FileName)
-                ' This writes the text cached when the form loaded, not the file's current
-                ' contents, so later imports or edits are not in the export.
                 Writer.Write(TextBox1.Text)
                 Writer.Flush()
                 Writer.Close()
@@ -155,6 +156,7 @@ Public Class SettingsPanelGeneral
             GetSettings.Filter = "INI (Win32 Settings) (*.ini)|*.ini"
             GetSettings.CheckFileExists = True
             GetSettings.Title = "Import PKMNCC Settings"
+            GetSettings.RestoreDirectory = True
 
             If GetSettings.ShowDialog = Windows.Forms.DialogResult.OK Then
 
@@ -163,13 +165,15 @@ Public Class SettingsPanelGeneral
                 If File.Exists("game.ini") Then
                     Dim ask = MsgBox("game.ini already exists, do you want to overwrite it?", MsgBoxStyle.YesNo, "File Overwrite")
                     If ask = MsgBoxResult.Yes Then
-                        ' File.Move throws if the destination already exists, so the old game.ini
-                        ' has to be deleted first. Answering No leaves both files as they were and
-                        ' shows no message.
+                        ' File.Move throws if the destination already exists, so the chosen file is
+                        ' moved in beside game.ini first and the old game.ini is deleted only once
+                        ' that has worked. Answering No leaves both files as they were and shows no
+                        ' message.
+                        File.Move(FinalSettings, "game.ini.import")
                         File.Delete("game.ini")
                         ' The chosen file is moved, not copied, so it no longer exists at its
                         ' original path afterwards.
-                        File.Move(FinalSettings, "game.ini")
+                        File.Move("game.ini.import", "game.ini")
                         MsgBox("File imported successfully.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "File Import")
                     End If
                 Else

@@ -70,7 +70,7 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
-    Public Sub GeneralPanel_ShowsGameIniStoresBehaviourAndResetsAll()
+    Public Sub GeneralPanel_ShowsGameIniStoresBehaviourImportsAndResetsAll()
         Run(Sub()
                 File.WriteAllText("game.ini", "[GamePlay]")
                 Settings.updates = "0"
@@ -79,9 +79,20 @@ Public Class SettingsTests
                 Assert.Equal("[GamePlay]", general.TextBox1.Text)
                 general.CloseLauncher.Checked = True
                 general.MinimiseBox.Checked = True
+                Settings.Reload()
                 Assert.Equal("0", Settings.LauncherReappear)
                 Assert.Equal("1", Settings.Minimising)
                 general.TabControl1.SelectedTab = general.TabPage6
+                ' Import moves the chosen file over game.ini; choosing game.ini itself keeps it.
+                Dim other As String = Path.Combine(Path.GetTempPath(), "pkmncc-import.ini")
+                File.WriteAllText(other, "[Imported]")
+                For Each chosen In {other, Path.GetFullPath("game.ini")}
+                    Using boxes As New Dialogs(DialogResult.Yes, Sub(dialog) ChooseFile(dialog, chosen))
+                        general.ImportButton.PerformClick()
+                    End Using
+                    Assert.Equal("[Imported]", File.ReadAllText("game.ini"))
+                Next
+                Assert.False(File.Exists(other))
                 Using boxes As New Dialogs(DialogResult.Yes)
                     general.ResetButton.PerformClick()
                     Assert.Equal({"Reset Settings", "Reset Settings"}, boxes.Titles)
