@@ -61,7 +61,7 @@ Partial Class SettingsPanelGame
         Me.TutorialLink = New System.Windows.Forms.LinkLabel()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.ControllerLabel = New System.Windows.Forms.Label()
-        Me.AntiMircoXLink = New System.Windows.Forms.LinkLabel()
+        Me.AntiMicroXLink = New System.Windows.Forms.LinkLabel()
         Me.GroupBox6 = New System.Windows.Forms.GroupBox()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.ControllerCheckBox = New System.Windows.Forms.CheckBox()
@@ -465,7 +465,7 @@ Partial Class SettingsPanelGame
         Me.GroupBox3.Controls.Add(Me.TutorialLink)
         Me.GroupBox3.Controls.Add(Me.Label5)
         Me.GroupBox3.Controls.Add(Me.ControllerLabel)
-        Me.GroupBox3.Controls.Add(Me.AntiMircoXLink)
+        Me.GroupBox3.Controls.Add(Me.AntiMicroXLink)
         Me.GroupBox3.Location = New System.Drawing.Point(3, 3)
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(403, 102)
@@ -513,16 +513,16 @@ Partial Class SettingsPanelGame
         Me.ControllerLabel.Text = "Change your controller bindings using AntiMicroX, then configure" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "your controls as a key" &
     "board in-game."
         '
-        'AntiMircoXLink
+        'AntiMicroXLink
         '
-        Me.AntiMircoXLink.AutoSize = True
-        Me.AntiMircoXLink.Location = New System.Drawing.Point(44, 53)
-        Me.AntiMircoXLink.Name = "AntiMircoXLink"
-        Me.AntiMircoXLink.Size = New System.Drawing.Size(87, 13)
-        Me.AntiMircoXLink.TabIndex = 0
-        Me.AntiMircoXLink.TabStop = True
-        Me.AntiMircoXLink.Text = "Run AntiMicroX"
-        Me.ToolTip1.SetToolTip(Me.AntiMircoXLink, "Start the AntiMicroX process to configure incompatible controllers.")
+        Me.AntiMicroXLink.AutoSize = True
+        Me.AntiMicroXLink.Location = New System.Drawing.Point(44, 53)
+        Me.AntiMicroXLink.Name = "AntiMicroXLink"
+        Me.AntiMicroXLink.Size = New System.Drawing.Size(87, 13)
+        Me.AntiMicroXLink.TabIndex = 0
+        Me.AntiMicroXLink.TabStop = True
+        Me.AntiMicroXLink.Text = "Run AntiMicroX"
+        Me.ToolTip1.SetToolTip(Me.AntiMicroXLink, "Start the AntiMicroX process to configure incompatible controllers.")
         '
         'GroupBox6
         '
@@ -754,7 +754,7 @@ Partial Class SettingsPanelGame
     Friend WithEvents TutorialLink As LinkLabel
     Friend WithEvents Label5 As Label
     Friend WithEvents ControllerLabel As Label
-    Friend WithEvents AntiMircoXLink As LinkLabel
+    Friend WithEvents AntiMicroXLink As LinkLabel
     Friend WithEvents VolumeTab As TabPage
     Friend WithEvents GroupBox7 As GroupBox
     Friend WithEvents MuteCheckBox As CheckBox

@@ -6,10 +6,8 @@ Public Class SettingsPanelGame
         Me.Close()
     End Sub
     Private Sub SettingsPanelGame_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim SavedStageSetting As Integer = 0
-        SavedStageSetting = My.Settings.StageSetting
         ' A saved index outside -1 to 10 throws here.
-        StageDropDown.SelectedIndex = SavedStageSetting
+        StageDropDown.SelectedIndex = My.Settings.StageSetting
         If My.Settings.StageRandom = 0 Then
             RandomCheckBox.Checked = False
         Else
@@ -104,7 +102,7 @@ Public Class SettingsPanelGame
         End If
     End Sub
 
-    Private Sub AntiMircoXLink_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles AntiMircoXLink.LinkClicked
+    Private Sub AntiMicroXLink_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles AntiMicroXLink.LinkClicked
         Call AntiMicro()
     End Sub
 
@@ -155,8 +153,7 @@ Public Class SettingsPanelGame
             sw.WriteLine("Editor.TestPlay.StageNb=" + rInt.ToString)
             My.Settings.StageSetting = rInt
         Else
-            Dim index As Integer = 0
-            index = StageDropDown.SelectedIndex
+            Dim index As Integer = StageDropDown.SelectedIndex
             sw.WriteLine("Editor.TestPlay.StageNb=" + index.ToString)
             My.Settings.StageSetting = index
             My.Settings.Save()
@@ -174,13 +171,13 @@ Public Class SettingsPanelGame
         My.Settings.RoundTimerSetting = RoundTimerSlider.Value.ToString
         sw.WriteLine("Editor.TestPlay.VSSinglePlay=" + RoundSlider.Value.ToString)
         My.Settings.RoundVSSetting = RoundSlider.Value.ToString
-        Dim theoboxSTR As String = HorizPixelNUD.Value.ToString
-        Dim paviostr As String = VertPixelNUD.Value.ToString
+        Dim horizontalWindow As String = HorizPixelNUD.Value.ToString
+        Dim verticalWindow As String = VertPixelNUD.Value.ToString
         ' For example, 1280 by 900 writes GameWindowSize_x=1280 and GameWindowSize_y=900.
-        sw.WriteLine("GameWindowSize_x=" + theoboxSTR)
-        sw.WriteLine("GameWindowSize_y=" + paviostr)
-        My.Settings.HorizontalWindow = theoboxSTR
-        My.Settings.VerticalWindow = paviostr
+        sw.WriteLine("GameWindowSize_x=" + horizontalWindow)
+        sw.WriteLine("GameWindowSize_y=" + verticalWindow)
+        My.Settings.HorizontalWindow = horizontalWindow
+        My.Settings.VerticalWindow = verticalWindow
         My.Settings.Save()
         If FullscreenCheckBox.Checked = True Then
             sw.WriteLine("GameScreenMode=1")

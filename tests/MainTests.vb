@@ -74,7 +74,7 @@ Public Class MainTests
                 End Using
                 Install(Path.Combine("antimicrox", "antimicrox.exe"))
                 Forms.SettingsPanelGame.Show()
-                ClickLink(Forms.SettingsPanelGame.AntiMircoXLink)
+                ClickLink(Forms.SettingsPanelGame.AntiMicroXLink)
                 Assert.True(WaitFor(Function() Started("antimicrox").Contains("antimicrox.exe")))
             End Sub)
     End Sub
