@@ -49,7 +49,7 @@ Public Class Main
         End If
     End Sub
     Private Sub Main_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Environment.CurrentDirectory = Application.StartupPath.ToString
+        Environment.CurrentDirectory = Application.StartupPath
         If File.Exists("pkmncc.exe") = False Then
             Label1.Visible = True
             Label1.Text = "Click the play button to download the required files."
@@ -216,7 +216,7 @@ Public Class Main
             Me.Opacity = fade / 100
             Me.Refresh()
             Thread.Sleep(50)
-            fade = fade + -20
+            fade -= 20
         Loop While (fade >= 10)
         My.Settings.ddraw = ""
     End Sub
@@ -227,7 +227,7 @@ Public Class Main
 #End Region
 
 #Region "Updater"
-    Private Sub BackgroundWorker1_DoWork(sender As Object, e As DoWorkEventArgs) Handles Updater.DoWork
+    Private Sub Updater_DoWork(sender As Object, e As DoWorkEventArgs) Handles Updater.DoWork
         'The code here is to download the launcher update.
         Try
             Invoke(Sub() TaskbarManager.Instance.SetProgressValue(ProgressBar1.Value, ProgressBar1.Maximum, Me.Handle))
@@ -252,10 +252,10 @@ Public Class Main
                 Dim dataBuffer As Byte()
                 Dim bytesRead As Integer
                 Dim totalBytesRead As Long = 0
-                Dim stopWatch0 As New Stopwatch()
+                Dim speedWatch As New Stopwatch()
                 Dim timeCount As Integer = 0
                 Do
-                    stopWatch0.Start()
+                    speedWatch.Start()
 
                     dataBuffer = New Byte(4095) {}
                     bytesRead = HttpWRes.GetResponseStream().Read(dataBuffer, 0, dataBuffer.Length)
@@ -268,18 +268,18 @@ Public Class Main
                     End If
 
                     fs.Write(dataBuffer, 0, bytesRead)
-                    stopWatch0.Stop()
+                    speedWatch.Stop()
                     timeCount += 1
 
                     If timeCount >= 5 Then
                         Dim dlSpeed As String
-                        dlSpeed = "" & Math.Round(((20 * 1024) / (stopWatch0.ElapsedMilliseconds / 1000)) / 1024 / 1024, 2) & " MB/s"
+                        dlSpeed = "" & Math.Round(((20 * 1024) / (speedWatch.ElapsedMilliseconds / 1000)) / 1024 / 1024, 2) & " MB/s"
                         Dim fileSize As String
                         fileSize = "" & Math.Round(iFileSize / 1024 / 1024, 2) & " MB"
                         Invoke(Sub() Label1.Text = "Downloading update... " & iPercent & "% of " & fileSize)
                         Updater.ReportProgress(iPercent)
                         Invoke(Sub() Label1.Refresh())
-                        stopWatch0.Reset()
+                        speedWatch.Reset()
                         timeCount = 0
                     End If
                 Loop While True
@@ -295,7 +295,7 @@ Public Class Main
 
     End Sub
 
-    Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles Updater.RunWorkerCompleted
+    Private Sub Updater_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles Updater.RunWorkerCompleted
         If e.Cancelled Then
             ' The download failed and DoWork said so: the launcher stays open, as before the update.
             Label1.Visible = False
@@ -317,7 +317,7 @@ Public Class Main
     End Sub
 
 
-    Private Sub BackgroundWorker1_ProgressChanged(sender As Object, e As ProgressChangedEventArgs) Handles Updater.ProgressChanged
+    Private Sub Updater_ProgressChanged(sender As Object, e As ProgressChangedEventArgs) Handles Updater.ProgressChanged
         ProgressBar1.Value = e.ProgressPercentage
         TaskbarManager.Instance.SetProgressValue(ProgressBar1.Value, ProgressBar1.Maximum, Me.Handle)
     End Sub
@@ -352,11 +352,11 @@ Public Class Main
                 Dim dataBuffer As Byte()
                 Dim bytesRead As Integer
                 Dim totalBytesRead As Long = 0
-                Dim stopWatch0 As New Stopwatch()
+                Dim speedWatch As New Stopwatch()
                 Dim timeCount As Integer = 0
                 Invoke(Sub() Label1.Text = "Downloading game update...")
                 Do
-                    stopWatch0.Start()
+                    speedWatch.Start()
 
                     dataBuffer = New Byte(4095) {}
                     bytesRead = HttpWRes.GetResponseStream().Read(dataBuffer, 0, dataBuffer.Length)
@@ -369,18 +369,18 @@ Public Class Main
                     End If
 
                     fs.Write(dataBuffer, 0, bytesRead)
-                    stopWatch0.Stop()
+                    speedWatch.Stop()
                     timeCount += 1
 
                     If timeCount >= 5 Then
                         Dim dlSpeed As String
-                        dlSpeed = "" & Math.Round(((20 * 1024) / (stopWatch0.ElapsedMilliseconds / 1000)) / 1024 / 1024, 2) & " MB/s"
+                        dlSpeed = "" & Math.Round(((20 * 1024) / (speedWatch.ElapsedMilliseconds / 1000)) / 1024 / 1024, 2) & " MB/s"
                         Dim fileSize As String
                         fileSize = "" & Math.Round(iFileSize / 1024 / 1024, 2) & " MB"
                         Invoke(Sub() Label1.Text = "Downloading update... " & iPercent & "% of " & fileSize)
                         BuildDownloader.ReportProgress(iPercent)
                         Invoke(Sub() Label1.Refresh())
-                        stopWatch0.Reset()
+                        speedWatch.Reset()
                         timeCount = 0
                     End If
                 Loop While True
@@ -392,11 +392,11 @@ Public Class Main
             'unzip
 
             Dim zipPath As String = "update.zip"
-            Dim path As String = Application.StartupPath.ToString
+            Dim path As String = Application.StartupPath
             Using zip As ZipFile = ZipFile.Read(zipPath)
-                Dim e1 As ZipEntry
-                For Each e1 In zip
-                    e1.Extract(path, ExtractExistingFileAction.OverwriteSilently)
+                Dim entry As ZipEntry
+                For Each entry In zip
+                    entry.Extract(path, ExtractExistingFileAction.OverwriteSilently)
                 Next
             End Using
         Catch
