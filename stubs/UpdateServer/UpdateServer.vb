@@ -18,10 +18,6 @@ Public Class FileServer
         _listener.BeginGetContext(AddressOf Serve, Nothing)
     End Sub
 
-    Public Sub [Stop]()
-        _listener.Close()
-    End Sub
-
     Private Sub Serve(result As IAsyncResult)
         Dim context As HttpListenerContext
         Try
